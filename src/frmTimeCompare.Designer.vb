@@ -31,6 +31,7 @@ Partial Class frmTimeCompare
 		'
 		'cmdCompare
 		'
+		Me.cmdCompare.AutoSize = True
 		Me.cmdCompare.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cmdCompare.Location = New System.Drawing.Point(120, 16)
 		Me.cmdCompare.Name = "cmdCompare"

@@ -42,8 +42,8 @@ Public Class frmTimeCompare
     End Sub
 
     Private Sub frmTimeCompare_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        ' This runs each time the form is activated again, so focus goes to the minute box rather
-        ' than txtHour, which is first in tab order.
-        txtMinute.Focus()
+        ' This runs each time the form is activated again, so focus goes back to txtHour, which is
+        ' first in tab order.
+        txtHour.Focus()
     End Sub
 End Class
