@@ -15,11 +15,11 @@ Public Class frmTimeCompare
         MsgBox("The time is " & strTimeNow & ".", MsgBoxStyle.OKOnly + MsgBoxStyle.Information, "Time")
 
         Dim intMinuteNow As Integer = CInt(Format(Now, "mm"))
-        ' "hh" gives 01 to 12, so 12:30 compares as later than 1:15.
-        Dim intHourNow As Integer = CInt(Format(Now, "hh"))
+        ' "hh" gives 01 to 12; Mod 12 makes 12 the first hour, so 12:30 compares as earlier than 1:15.
+        Dim intHourNow As Integer = CInt(Format(Now, "hh")) Mod 12
         ' CInt throws on empty or non-numeric text, and no range is checked.
         Dim intMinuteComp As Integer = CInt(txtMinute.Text)
-        Dim intHourComp As Integer = CInt(txtHour.Text)
+        Dim intHourComp As Integer = CInt(txtHour.Text) Mod 12
 
         ' Minutes decide only when the hours are equal.
         If intHourNow > intHourComp Then

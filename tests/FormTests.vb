@@ -34,13 +34,14 @@ Public Class FormTests
         Using form As New frmTimeCompare()
             form.Show()
             Dim hour = CInt(Format(Now, "hh")), minute = CInt(Format(Now, "mm"))
-            For Each entered In {({hour - 1, minute}), ({hour + 1, minute}), ({hour, minute - 1}), ({hour, minute + 1}), ({hour, minute})}
+            For Each entered In {({hour - 1, minute}), ({hour + 1, minute}), ({hour, minute - 1}), ({hour, minute + 1}), ({hour, minute}), ({12, minute})}
                 Dim before = Format(Now, "hh:mm")
                 Dim messages = Compare(form, CStr(entered(0)), CStr(entered(1)))
                 Assert.Contains(messages(0), {"The time is " & before & ".", "The time is " & Format(Now, "hh:mm") & "."})
                 ' The answer follows the time shown, in case the minute turned over before the click.
                 Dim shownHour = CInt(messages(0).Substring(12, 2)), shownMinute = CInt(messages(0).Substring(15, 2))
-                Dim order = If(shownHour <> entered(0), shownHour.CompareTo(entered(0)), shownMinute.CompareTo(entered(1)))
+                ' On a 12-hour clock the 12 o'clock hour comes before 1.
+                Dim order = If(shownHour <> entered(0), (shownHour Mod 12).CompareTo(entered(0) Mod 12), shownMinute.CompareTo(entered(1)))
                 Assert.Equal({messages(0), answers(Math.Sign(order) + 1)}, messages)
             Next
             Assert.Throws(Of InvalidCastException)(Sub() Compare(form, "", "0"))
