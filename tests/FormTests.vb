@@ -41,7 +41,7 @@ Public Class FormTests
                 ' The answer follows the time shown, in case the minute turned over before the click.
                 Dim shownHour = CInt(messages(0).Substring(12, 2)), shownMinute = CInt(messages(0).Substring(15, 2))
                 ' On a 12-hour clock the 12 o'clock hour comes before 1.
-                Dim order = If(shownHour <> entered(0), (shownHour Mod 12).CompareTo(entered(0) Mod 12), shownMinute.CompareTo(entered(1)))
+                Dim order = If(shownHour Mod 12 <> entered(0) Mod 12, (shownHour Mod 12).CompareTo(entered(0) Mod 12), shownMinute.CompareTo(entered(1)))
                 Assert.Equal({messages(0), answers(Math.Sign(order) + 1)}, messages)
             Next
             Assert.Throws(Of InvalidCastException)(Sub() Compare(form, "", "0"))
