@@ -21,7 +21,7 @@ Partial Class frmTimeCompare
 	Friend WithEvents lblHour As System.Windows.Forms.Label
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.cmdCompare = New System.Windows.Forms.Button
-		Me.lblLabel = New System.Windows.Forms.Label
+		Me.lblDescription = New System.Windows.Forms.Label
 		Me.lblHour = New System.Windows.Forms.Label
 		Me.lblMinute = New System.Windows.Forms.Label
 		Me.txtMinute = New System.Windows.Forms.TextBox
@@ -38,13 +38,13 @@ Partial Class frmTimeCompare
 		Me.cmdCompare.TabIndex = 2
 		Me.cmdCompare.Text = "Compare"
 		'
-		'lblLabel
+		'lblDescription
 		'
-		Me.lblLabel.Location = New System.Drawing.Point(8, 112)
-		Me.lblLabel.Name = "lblLabel"
-		Me.lblLabel.Size = New System.Drawing.Size(304, 136)
-		Me.lblLabel.TabIndex = 1
-		Me.lblLabel.Text = "This program will compare the current time with the time you specify.  It doesn't" & _
+		Me.lblDescription.Location = New System.Drawing.Point(8, 112)
+		Me.lblDescription.Name = "lblDescription"
+		Me.lblDescription.Size = New System.Drawing.Size(304, 136)
+		Me.lblDescription.TabIndex = 1
+		Me.lblDescription.Text = "This program will compare the current time with the time you specify.  It doesn't" & _
 		" compare AM and PM, though.  If you can't find out how to do that, just reply to " & _
 		"your thread asking for it.  Please don't screw with it unless you want it to puke" & _
 		" all over you -I didn't program it to handle user stupidity. :p"
@@ -94,7 +94,7 @@ Partial Class frmTimeCompare
 		Me.AcceptButton = Me.cmdCompare
 		Me.AutoScaleBaseSize = New System.Drawing.Size(7, 16)
 		Me.ClientSize = New System.Drawing.Size(320, 250)
-		Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblColon, Me.txtHour, Me.txtMinute, Me.lblMinute, Me.lblHour, Me.lblLabel, Me.cmdCompare})
+		Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblColon, Me.txtHour, Me.txtMinute, Me.lblMinute, Me.lblHour, Me.lblDescription, Me.cmdCompare})
 		Me.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Name = "frmTimeCompare"
 		Me.Text = "Time Compare"
@@ -106,5 +106,5 @@ Partial Class frmTimeCompare
     Friend WithEvents txtHour As System.Windows.Forms.TextBox
     Friend WithEvents lblColon As System.Windows.Forms.Label
     Friend WithEvents cmdCompare As System.Windows.Forms.Button
-    Friend WithEvents lblLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDescription As System.Windows.Forms.Label
 End Class
