@@ -10,9 +10,9 @@ Public Class FormTests
             AddHandler closer.Tick,
                 Sub()
                     For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                        If text IsNot Nothing AndAlso box.Visible Then
-                            messages.Add(CStr(text.GetValue(box)))
+                        Dim textField = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        If textField IsNot Nothing AndAlso box.Visible Then
+                            messages.Add(CStr(textField.GetValue(box)))
                             box.Close()
                         End If
                     Next
